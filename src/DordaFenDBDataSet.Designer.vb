@@ -4,8 +4,473 @@ Option Explicit On
 Partial Public Class DordaFenDBDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tableTransactionSingleTBL As TransactionSingleTBLDataTable
+    
+    Private tableTransactionsTBL As TransactionsTBLDataTable
+    
+    Private tableDataEntryUpd As DataEntryUpdDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property TransactionSingleTBL() As TransactionSingleTBLDataTable
+        Get
+            Return Me.tableTransactionSingleTBL
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property TransactionsTBL() As TransactionsTBLDataTable
+        Get
+            Return Me.tableTransactionsTBL
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property DataEntryUpd() As DataEntryUpdDataTable
+        Get
+            Return Me.tableDataEntryUpd
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DordaFenDBDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DordaFenDBDataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableTransactionSingleTBL = New TransactionSingleTBLDataTable()
+        MyBase.Tables.Add(Me.tableTransactionSingleTBL)
+        Me.tableTransactionsTBL = New TransactionsTBLDataTable()
+        MyBase.Tables.Add(Me.tableTransactionsTBL)
+        Me.tableDataEntryUpd = New DataEntryUpdDataTable()
+        MyBase.Tables.Add(Me.tableDataEntryUpd)
+    End Sub
+    
     Partial Public Class TransactionSingleTBLDataTable
         Inherits Global.System.Data.TypedTableBase(Of TransactionSingleTBLRow)
+        
+        Private columnMSID As Global.System.Data.DataColumn
+        
+        Private columnMSVoucherName As Global.System.Data.DataColumn
+        
+        Private columnMSVoucherType As Global.System.Data.DataColumn
+        
+        Private columnMSInvNo As Global.System.Data.DataColumn
+        
+        Private columnMSParyt As Global.System.Data.DataColumn
+        
+        Private columnMSTaxNo As Global.System.Data.DataColumn
+        
+        Private columnMSReference As Global.System.Data.DataColumn
+        
+        Private columnMSDate As Global.System.Data.DataColumn
+        
+        Private columnMSTime As Global.System.Data.DataColumn
+        
+        Private columnMSPriceList As Global.System.Data.DataColumn
+        
+        Private columnMSEmployee As Global.System.Data.DataColumn
+        
+        Private columnMSUser As Global.System.Data.DataColumn
+        
+        Private columnMSBranch As Global.System.Data.DataColumn
+        
+        Private columnMSTotalQty As Global.System.Data.DataColumn
+        
+        Private columnMSSgstTotal As Global.System.Data.DataColumn
+        
+        Private columnMSCgstTotal As Global.System.Data.DataColumn
+        
+        Private columnMSIgstTotal As Global.System.Data.DataColumn
+        
+        Private columnMSCessTotal As Global.System.Data.DataColumn
+        
+        Private columnMSGrandTotal As Global.System.Data.DataColumn
+        
+        Private columnMSDiscountTotal As Global.System.Data.DataColumn
+        
+        Private columnMSTaxableAmtTotal As Global.System.Data.DataColumn
+        
+        Private columnMSTaxTotal As Global.System.Data.DataColumn
+        
+        Private columnMSNetTotal As Global.System.Data.DataColumn
+        
+        Private columnMSProfitTotal As Global.System.Data.DataColumn
+        
+        Private columnMSModeOfPayment As Global.System.Data.DataColumn
+        
+        Private columnMSMOPCashAccount As Global.System.Data.DataColumn
+        
+        Private columnMSMOPCashAmt As Global.System.Data.DataColumn
+        
+        Private columnMSMOPBankAccount As Global.System.Data.DataColumn
+        
+        Private columnMSMOPBankAmt As Global.System.Data.DataColumn
+        
+        Private columnMSMOPCreditAccount As Global.System.Data.DataColumn
+        
+        Private columnMSMOPCreditAmt As Global.System.Data.DataColumn
+        
+        Private columnMSExtraAccounts As Global.System.Data.DataColumn
+        
+        Private columnMSExtraAccDetails As Global.System.Data.DataColumn
+        
+        Private columnMSNarration As Global.System.Data.DataColumn
+        
+        Private columnMSImportingStatus As Global.System.Data.DataColumn
+        
+        Private columnMSAmtInwords As Global.System.Data.DataColumn
+        
+        Private columnMSCollectedAmt As Global.System.Data.DataColumn
+        
+        Private columnMSBalanceAmt As Global.System.Data.DataColumn
+        
+        Private columnMSExtraAccAmt As Global.System.Data.DataColumn
+        
+        Private columnMSNetMinExtraAcc As Global.System.Data.DataColumn
+        
+        Private columnMSDestinationBranch As Global.System.Data.DataColumn
+        
+        Private columnMSTransactionBranch As Global.System.Data.DataColumn
+        
+        Private columnMSProcessStatus As Global.System.Data.DataColumn
+        
+        Private columnMSStkLocation As Global.System.Data.DataColumn
+        
+        Private columnMSStkDestLocation As Global.System.Data.DataColumn
+        
+        Private columnMSRoud As Global.System.Data.DataColumn
+        
+        Private columnMSRoudSymbol As Global.System.Data.DataColumn
+        
+        Private columnMSProjectRef As Global.System.Data.DataColumn
+        
+        Private columnMSArea As Global.System.Data.DataColumn
+        
+        Private columnMSTotalCost As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TransactionSingleTBL"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSVoucherTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSVoucherType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSInvNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSInvNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSParytColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSParyt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSTaxNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSTaxNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSReferenceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSReference
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSPriceListColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSPriceList
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSEmployeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSEmployee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSUser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSBranchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSBranch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSTotalQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSTotalQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSSgstTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSSgstTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSCgstTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSCgstTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSIgstTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSIgstTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSCessTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSCessTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSGrandTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSGrandTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSDiscountTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSDiscountTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSTaxableAmtTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSTaxableAmtTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSTaxTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSTaxTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSNetTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSNetTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSProfitTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSProfitTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSModeOfPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSModeOfPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPCashAccountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPCashAccount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPCashAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPCashAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPBankAccountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPBankAccount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPBankAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPBankAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPCreditAccountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPCreditAccount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSMOPCreditAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSMOPCreditAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSExtraAccountsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSExtraAccounts
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSExtraAccDetailsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSExtraAccDetails
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSNarrationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSNarration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSImportingStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSImportingStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSAmtInwordsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSAmtInwords
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSCollectedAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSCollectedAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSBalanceAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSBalanceAmt
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event TransactionSingleTBLRowChanging As TransactionSingleTBLRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event TransactionSingleTBLRowChanged As TransactionSingleTBLRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event TransactionSingleTBLRowDeleting As TransactionSingleTBLRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event TransactionSingleTBLRowDeleted As TransactionSingleTBLRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -590,6 +1055,302 @@ Partial Public Class DordaFenDBDataSet
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MModeOfItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMModeOfItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MUnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MManufacturerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMManufacturer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MRackColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMRack
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MBatchCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMBatchCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MBatchPackingDtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMBatchPackingDt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MBatchExpiryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMBatchExpiry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxClassColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxClass
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxPerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxPer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MQtyINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMQtyIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MQtyOUTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMQtyOUT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MDiscountPercPerItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMDiscountPercPerItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MDiscAmtPerItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMDiscAmtPerItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxableRatePerItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxableRatePerItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxRatePerItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxRatePerItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxableRateWithTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxableRateWithTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSgstPerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSgstPer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSgstAmtTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSgstAmtTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCgstPerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCgstPer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCgstAmtTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCgstAmtTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MIGstPerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMIGstPer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MIgstAmtTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMIgstAmtTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCessPerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCessPer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCessAmtTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCessAmtTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MGrandTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMGrandTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MDiscountTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMDiscountTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxableTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxableTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MTaxTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTaxTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MNetTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMNetTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MCostRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCostRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MSalesRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMSalesRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MWholeSaleRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMWholeSaleRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MMrpRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMMrpRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MProfitPerQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMProfitPerQty
+            End Get
+        End Property
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event TransactionsTBLRowChanging As TransactionsTBLRowChangeEventHandler
         
@@ -602,6 +1363,114 @@ Partial Public Class DordaFenDBDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event TransactionsTBLRowDeleted As TransactionsTBLRowChangeEventHandler
         
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Delegate Sub TransactionSingleTBLRowChangeEventHandler(ByVal sender As Object, ByVal e As TransactionSingleTBLRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Delegate Sub TransactionsTBLRowChangeEventHandler(ByVal sender As Object, ByVal e As TransactionsTBLRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class DataEntryUpdDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DataEntryUpdRow)
+        
+        Private columnUpdName As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DataEntryUpd"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnUpdName = New Global.System.Data.DataColumn("UpdName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUpdName)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUpdName}, true))
+            Me.columnUpdName.AllowDBNull = false
+            Me.columnUpdName.Unique = true
+            Me.columnUpdName.MaxLength = 50
+            Me.columnStatus.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DataEntryUpdRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DataEntryUpdRow)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class DataEntryUpdRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Class TransactionSingleTBLRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As TransactionSingleTBLRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New(ByVal row As TransactionSingleTBLRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Class TransactionsTBLRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As TransactionsTBLRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New(ByVal row As TransactionsTBLRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
     End Class
     
 End Class

@@ -3,8 +3,167 @@ Option Explicit On
 
 Namespace DordaFenDBDataSetTableAdapters
     
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Partial Public Class TransactionSingleTBLTableAdapter
         Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _transaction As Global.System.Data.SqlClient.SqlTransaction
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Property Transaction() As Global.System.Data.SqlClient.SqlTransaction
+            Get
+                Return Me._transaction
+            End Get
+            Set
+                Me._transaction = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    Me.CommandCollection(i).Transaction = Me._transaction
+                    i = (i + 1)
+                Loop
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                    Me.Adapter.DeleteCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                    Me.Adapter.InsertCommand.Transaction = Me._transaction
+                End If
+                If ((Not (Me.Adapter) Is Nothing)  _
+                            AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                    Me.Adapter.UpdateCommand.Transaction = Me._transaction
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT MSID, MSVoucherName, MSVoucherType, MSInvNo, MSParyt, MSTaxNo, MSReferenc"& _
+                "e, MSDate, MSTime, MSPriceList, MSEmployee, MSUser, MSBranch, MSTotalQty, MSSgst"& _
+                "Total, MSCgstTotal, MSIgstTotal, MSCessTotal, MSGrandTotal, MSDiscountTotal, MST"& _
+                "axableAmtTotal, MSTaxTotal, MSNetTotal, MSProfitTotal, MSModeOfPayment, MSMOPCas"& _
+                "hAccount, MSMOPCashAmt, MSMOPBankAccount, MSMOPBankAmt, MSMOPCreditAccount, MSMO"& _
+                "PCreditAmt, MSExtraAccounts, MSExtraAccDetails, MSNarration, MSImportingStatus, "& _
+                "MSAmtInwords, MSCollectedAmt, MSBalanceAmt, MSExtraAccAmt, MSNetMinExtraAcc, MSD"& _
+                "estinationBranch, MSTransactionBranch, MSProcessStatus, MSStkLocation, MSStkDest"& _
+                "Location, MSRoud, MSRoudSymbol, MSProjectRef, MSArea, MSTotalCost FROM dbo.Trans"& _
+                "actionSingleTBL"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DordaFenDBDataSet.TransactionSingleTBLDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -536,6 +695,588 @@ Namespace DordaFenDBDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MSID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "MSID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal MSVoucherName As String, ByVal MSVoucherType As String, ByVal MSInvNo As Global.System.Nullable(Of Integer), ByVal MSParyt As String, ByVal MSTaxNo As String, ByVal MSReference As String, ByVal MSDate As Global.System.Nullable(Of Date), ByVal MSTime As Global.System.Nullable(Of Global.System.TimeSpan), ByVal MSPriceList As String, ByVal MSEmployee As String, ByVal MSUser As String, ByVal MSBranch As String, ByVal MSTotalQty As Global.System.Nullable(Of Decimal), ByVal MSSgstTotal As Global.System.Nullable(Of Decimal), ByVal MSCgstTotal As Global.System.Nullable(Of Decimal), ByVal MSIgstTotal As Global.System.Nullable(Of Decimal), ByVal MSCessTotal As Global.System.Nullable(Of Decimal), ByVal MSGrandTotal As Global.System.Nullable(Of Decimal), ByVal MSDiscountTotal As Global.System.Nullable(Of Decimal), ByVal MSTaxableAmtTotal As Global.System.Nullable(Of Decimal), ByVal MSTaxTotal As Global.System.Nullable(Of Decimal), ByVal MSNetTotal As Global.System.Nullable(Of Decimal), ByVal MSProfitTotal As Global.System.Nullable(Of Decimal), ByVal MSModeOfPayment As String, ByVal MSMOPCashAccount As String, ByVal MSMOPCashAmt As Global.System.Nullable(Of Decimal), ByVal MSMOPBankAccount As String, ByVal MSMOPBankAmt As Global.System.Nullable(Of Decimal), ByVal MSMOPCreditAccount As String, ByVal MSMOPCreditAmt As Global.System.Nullable(Of Decimal), ByVal MSExtraAccounts As Global.System.Nullable(Of Decimal), ByVal MSExtraAccDetails As String, ByVal MSNarration As String, ByVal MSImportingStatus As String, ByVal MSAmtInwords As String, ByVal MSCollectedAmt As Global.System.Nullable(Of Decimal), ByVal MSBalanceAmt As Global.System.Nullable(Of Decimal), ByVal MSExtraAccAmt As Global.System.Nullable(Of Decimal), ByVal MSNetMinExtraAcc As Global.System.Nullable(Of Decimal), ByVal MSDestinationBranch As String, ByVal MSTransactionBranch As String, ByVal MSProcessStatus As String, ByVal MSStkLocation As String, ByVal MSStkDestLocation As String, ByVal MSRoud As Global.System.Nullable(Of Decimal), ByVal MSRoudSymbol As String, ByVal MSProjectRef As String, ByVal MSArea As String, ByVal MSTotalCost As Global.System.Nullable(Of Decimal), ByVal Original_MSID As Integer, ByVal Original_MSVoucherName As String, ByVal Original_MSVoucherType As String, ByVal Original_MSInvNo As Global.System.Nullable(Of Integer), ByVal Original_MSParyt As String, ByVal Original_MSTaxNo As String, ByVal Original_MSDate As Global.System.Nullable(Of Date), ByVal Original_MSTime As Global.System.Nullable(Of Global.System.TimeSpan), ByVal Original_MSPriceList As String, ByVal Original_MSEmployee As String, ByVal Original_MSUser As String, ByVal Original_MSBranch As String, ByVal Original_MSTotalQty As Global.System.Nullable(Of Decimal), ByVal Original_MSSgstTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSCgstTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSIgstTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSCessTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSGrandTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSDiscountTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSTaxableAmtTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSTaxTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSNetTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSProfitTotal As Global.System.Nullable(Of Decimal), ByVal Original_MSModeOfPayment As String, ByVal Original_MSMOPCashAccount As String, ByVal Original_MSMOPCashAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSMOPBankAccount As String, ByVal Original_MSMOPBankAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSMOPCreditAccount As String, ByVal Original_MSMOPCreditAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSExtraAccounts As Global.System.Nullable(Of Decimal), ByVal Original_MSImportingStatus As String, ByVal Original_MSCollectedAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSBalanceAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSExtraAccAmt As Global.System.Nullable(Of Decimal), ByVal Original_MSNetMinExtraAcc As Global.System.Nullable(Of Decimal), ByVal Original_MSDestinationBranch As String, ByVal Original_MSTransactionBranch As String, ByVal Original_MSProcessStatus As String, ByVal Original_MSStkLocation As String, ByVal Original_MSStkDestLocation As String, ByVal Original_MSRoud As Global.System.Nullable(Of Decimal), ByVal Original_MSRoudSymbol As String, ByVal Original_MSProjectRef As String, ByVal Original_MSArea As String, ByVal Original_MSTotalCost As Global.System.Nullable(Of Decimal), ByVal MSID As Integer) As Integer
+            If (MSVoucherName Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(MSVoucherName, String)
+            End If
+            If (MSVoucherType Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(MSVoucherType, String)
+            End If
+            If (MSInvNo.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(MSInvNo.Value, Integer)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (MSParyt Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(MSParyt, String)
+            End If
+            If (MSTaxNo Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(MSTaxNo, String)
+            End If
+            If (MSReference Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(MSReference, String)
+            End If
+            If (MSDate.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(MSDate.Value, Date)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(6).Value = Global.System.DBNull.Value
+            End If
+            If (MSTime.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(MSTime.Value, Global.System.TimeSpan)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (MSPriceList Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(8).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(MSPriceList, String)
+            End If
+            If (MSEmployee Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(MSEmployee, String)
+            End If
+            If (MSUser Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(10).Value = CType(MSUser, String)
+            End If
+            If (MSBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(MSBranch, String)
+            End If
+            If (MSTotalQty.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(12).Value = CType(MSTotalQty.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
+            End If
+            If (MSSgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(MSSgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(13).Value = Global.System.DBNull.Value
+            End If
+            If (MSCgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(MSCgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(14).Value = Global.System.DBNull.Value
+            End If
+            If (MSIgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(15).Value = CType(MSIgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(15).Value = Global.System.DBNull.Value
+            End If
+            If (MSCessTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(16).Value = CType(MSCessTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(16).Value = Global.System.DBNull.Value
+            End If
+            If (MSGrandTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(17).Value = CType(MSGrandTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(17).Value = Global.System.DBNull.Value
+            End If
+            If (MSDiscountTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(18).Value = CType(MSDiscountTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(18).Value = Global.System.DBNull.Value
+            End If
+            If (MSTaxableAmtTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(19).Value = CType(MSTaxableAmtTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(19).Value = Global.System.DBNull.Value
+            End If
+            If (MSTaxTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(20).Value = CType(MSTaxTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(20).Value = Global.System.DBNull.Value
+            End If
+            If (MSNetTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(21).Value = CType(MSNetTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(21).Value = Global.System.DBNull.Value
+            End If
+            If (MSProfitTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(22).Value = CType(MSProfitTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(22).Value = Global.System.DBNull.Value
+            End If
+            If (MSModeOfPayment Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(23).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(23).Value = CType(MSModeOfPayment, String)
+            End If
+            If (MSMOPCashAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(24).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(24).Value = CType(MSMOPCashAccount, String)
+            End If
+            If (MSMOPCashAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(MSMOPCashAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(25).Value = Global.System.DBNull.Value
+            End If
+            If (MSMOPBankAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(26).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(26).Value = CType(MSMOPBankAccount, String)
+            End If
+            If (MSMOPBankAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(27).Value = CType(MSMOPBankAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(27).Value = Global.System.DBNull.Value
+            End If
+            If (MSMOPCreditAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(28).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(28).Value = CType(MSMOPCreditAccount, String)
+            End If
+            If (MSMOPCreditAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(29).Value = CType(MSMOPCreditAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(29).Value = Global.System.DBNull.Value
+            End If
+            If (MSExtraAccounts.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(30).Value = CType(MSExtraAccounts.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(30).Value = Global.System.DBNull.Value
+            End If
+            If (MSExtraAccDetails Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(31).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(31).Value = CType(MSExtraAccDetails, String)
+            End If
+            If (MSNarration Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(32).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(32).Value = CType(MSNarration, String)
+            End If
+            If (MSImportingStatus Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(33).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(33).Value = CType(MSImportingStatus, String)
+            End If
+            If (MSAmtInwords Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(34).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(34).Value = CType(MSAmtInwords, String)
+            End If
+            If (MSCollectedAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(35).Value = CType(MSCollectedAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(35).Value = Global.System.DBNull.Value
+            End If
+            If (MSBalanceAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(36).Value = CType(MSBalanceAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(36).Value = Global.System.DBNull.Value
+            End If
+            If (MSExtraAccAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(37).Value = CType(MSExtraAccAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(37).Value = Global.System.DBNull.Value
+            End If
+            If (MSNetMinExtraAcc.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(38).Value = CType(MSNetMinExtraAcc.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(38).Value = Global.System.DBNull.Value
+            End If
+            If (MSDestinationBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(39).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(39).Value = CType(MSDestinationBranch, String)
+            End If
+            If (MSTransactionBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(40).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(40).Value = CType(MSTransactionBranch, String)
+            End If
+            If (MSProcessStatus Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(41).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(41).Value = CType(MSProcessStatus, String)
+            End If
+            If (MSStkLocation Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(42).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(42).Value = CType(MSStkLocation, String)
+            End If
+            If (MSStkDestLocation Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(43).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(43).Value = CType(MSStkDestLocation, String)
+            End If
+            If (MSRoud.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(44).Value = CType(MSRoud.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(44).Value = Global.System.DBNull.Value
+            End If
+            If (MSRoudSymbol Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(45).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(45).Value = CType(MSRoudSymbol, String)
+            End If
+            If (MSProjectRef Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(46).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(46).Value = CType(MSProjectRef, String)
+            End If
+            If (MSArea Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(47).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(47).Value = CType(MSArea, String)
+            End If
+            If (MSTotalCost.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(48).Value = CType(MSTotalCost.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(48).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(49).Value = CType(Original_MSID, Integer)
+            If (Original_MSVoucherName Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(50).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(51).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(50).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(51).Value = CType(Original_MSVoucherName, String)
+            End If
+            If (Original_MSVoucherType Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(52).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(53).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(52).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(53).Value = CType(Original_MSVoucherType, String)
+            End If
+            If (Original_MSInvNo.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(54).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(55).Value = CType(Original_MSInvNo.Value, Integer)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(54).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(55).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSParyt Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(56).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(57).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(56).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(57).Value = CType(Original_MSParyt, String)
+            End If
+            If (Original_MSTaxNo Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(58).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(59).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(58).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(59).Value = CType(Original_MSTaxNo, String)
+            End If
+            If (Original_MSDate.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(60).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(61).Value = CType(Original_MSDate.Value, Date)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(60).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(61).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSTime.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(62).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(63).Value = CType(Original_MSTime.Value, Global.System.TimeSpan)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(62).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(63).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSPriceList Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(64).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(65).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(64).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(65).Value = CType(Original_MSPriceList, String)
+            End If
+            If (Original_MSEmployee Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(66).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(67).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(66).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(67).Value = CType(Original_MSEmployee, String)
+            End If
+            If (Original_MSUser Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(68).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(69).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(68).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(69).Value = CType(Original_MSUser, String)
+            End If
+            If (Original_MSBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(70).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(71).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(70).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(71).Value = CType(Original_MSBranch, String)
+            End If
+            If (Original_MSTotalQty.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(72).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(73).Value = CType(Original_MSTotalQty.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(72).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(73).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSSgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(74).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(75).Value = CType(Original_MSSgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(74).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(75).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSCgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(76).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(77).Value = CType(Original_MSCgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(76).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(77).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSIgstTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(78).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(79).Value = CType(Original_MSIgstTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(78).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(79).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSCessTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(80).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(81).Value = CType(Original_MSCessTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(80).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(81).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSGrandTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(82).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(83).Value = CType(Original_MSGrandTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(82).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(83).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSDiscountTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(84).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(85).Value = CType(Original_MSDiscountTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(84).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(85).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSTaxableAmtTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(86).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(87).Value = CType(Original_MSTaxableAmtTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(86).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(87).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSTaxTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(88).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(89).Value = CType(Original_MSTaxTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(88).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(89).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSNetTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(90).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(91).Value = CType(Original_MSNetTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(90).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(91).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSProfitTotal.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(92).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(93).Value = CType(Original_MSProfitTotal.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(92).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(93).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSModeOfPayment Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(94).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(95).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(94).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(95).Value = CType(Original_MSModeOfPayment, String)
+            End If
+            If (Original_MSMOPCashAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(96).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(97).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(96).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(97).Value = CType(Original_MSMOPCashAccount, String)
+            End If
+            If (Original_MSMOPCashAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(98).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(99).Value = CType(Original_MSMOPCashAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(98).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(99).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSMOPBankAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(100).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(101).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(100).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(101).Value = CType(Original_MSMOPBankAccount, String)
+            End If
+            If (Original_MSMOPBankAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(102).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(103).Value = CType(Original_MSMOPBankAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(102).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(103).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSMOPCreditAccount Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(104).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(105).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(104).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(105).Value = CType(Original_MSMOPCreditAccount, String)
+            End If
+            If (Original_MSMOPCreditAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(106).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(107).Value = CType(Original_MSMOPCreditAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(106).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(107).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSExtraAccounts.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(108).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(109).Value = CType(Original_MSExtraAccounts.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(108).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(109).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSImportingStatus Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(110).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(111).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(110).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(111).Value = CType(Original_MSImportingStatus, String)
+            End If
+            If (Original_MSCollectedAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(112).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(113).Value = CType(Original_MSCollectedAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(112).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(113).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSBalanceAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(114).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(115).Value = CType(Original_MSBalanceAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(114).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(115).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSExtraAccAmt.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(116).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(117).Value = CType(Original_MSExtraAccAmt.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(116).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(117).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSNetMinExtraAcc.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(118).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(119).Value = CType(Original_MSNetMinExtraAcc.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(118).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(119).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSDestinationBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(120).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(121).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(120).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(121).Value = CType(Original_MSDestinationBranch, String)
+            End If
+            If (Original_MSTransactionBranch Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(122).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(123).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(122).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(123).Value = CType(Original_MSTransactionBranch, String)
+            End If
+            If (Original_MSProcessStatus Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(124).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(125).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(124).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(125).Value = CType(Original_MSProcessStatus, String)
+            End If
+            If (Original_MSStkLocation Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(126).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(127).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(126).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(127).Value = CType(Original_MSStkLocation, String)
+            End If
+            If (Original_MSStkDestLocation Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(128).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(129).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(128).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(129).Value = CType(Original_MSStkDestLocation, String)
+            End If
+            If (Original_MSRoud.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(130).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(131).Value = CType(Original_MSRoud.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(130).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(131).Value = Global.System.DBNull.Value
+            End If
+            If (Original_MSRoudSymbol Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(132).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(133).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(132).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(133).Value = CType(Original_MSRoudSymbol, String)
+            End If
+            If (Original_MSProjectRef Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(134).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(135).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(134).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(135).Value = CType(Original_MSProjectRef, String)
+            End If
+            If (Original_MSArea Is Nothing) Then
+                Me.Adapter.UpdateCommand.Parameters(136).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(137).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(136).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(137).Value = CType(Original_MSArea, String)
+            End If
+            If (Original_MSTotalCost.HasValue = True) Then
+                Me.Adapter.UpdateCommand.Parameters(138).Value = CType(0, Object)
+                Me.Adapter.UpdateCommand.Parameters(139).Value = CType(Original_MSTotalCost.Value, Decimal)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(138).Value = CType(1, Object)
+                Me.Adapter.UpdateCommand.Parameters(139).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(140).Value = CType(MSID, Integer)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open) _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open()
+            End If
+            Try
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close()
+                End If
+            End Try
+        End Function
     End Class
     
 End Namespace
