@@ -104,10 +104,11 @@ Namespace DordaFenDBDataSetTableAdapters
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Function UpdateUpdatedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateUpdatedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._transactionSingleTBLTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.TransactionSingleTBL.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._transactionSingleTBLTableAdapter.Update(updatedRows))
@@ -116,6 +117,7 @@ Namespace DordaFenDBDataSetTableAdapters
             End If
             If (Not (Me._transactionsTBLTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.TransactionsTBL.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._transactionsTBLTableAdapter.Update(updatedRows))
@@ -124,6 +126,7 @@ Namespace DordaFenDBDataSetTableAdapters
             End If
             If (Not (Me._dataEntryUpdTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.DataEntryUpd.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._dataEntryUpdTableAdapter.Update(updatedRows))
@@ -138,7 +141,7 @@ Namespace DordaFenDBDataSetTableAdapters
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Function UpdateInsertedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateInsertedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._transactionSingleTBLTableAdapter) Is Nothing) Then
                 Dim addedRows() As Global.System.Data.DataRow = dataSet.TransactionSingleTBL.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
@@ -146,6 +149,7 @@ Namespace DordaFenDBDataSetTableAdapters
                             AndAlso (0 < addedRows.Length)) Then
                     result = (result + Me._transactionSingleTBLTableAdapter.Update(addedRows))
                     allChangedRows.AddRange(addedRows)
+                    allAddedRows.AddRange(addedRows)
                 End If
             End If
             If (Not (Me._transactionsTBLTableAdapter) Is Nothing) Then
@@ -154,6 +158,7 @@ Namespace DordaFenDBDataSetTableAdapters
                             AndAlso (0 < addedRows.Length)) Then
                     result = (result + Me._transactionsTBLTableAdapter.Update(addedRows))
                     allChangedRows.AddRange(addedRows)
+                    allAddedRows.AddRange(addedRows)
                 End If
             End If
             If (Not (Me._dataEntryUpdTableAdapter) Is Nothing) Then
@@ -162,6 +167,7 @@ Namespace DordaFenDBDataSetTableAdapters
                             AndAlso (0 < addedRows.Length)) Then
                     result = (result + Me._dataEntryUpdTableAdapter.Update(addedRows))
                     allChangedRows.AddRange(addedRows)
+                    allAddedRows.AddRange(addedRows)
                 End If
             End If
             Return result
@@ -172,7 +178,7 @@ Namespace DordaFenDBDataSetTableAdapters
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Function UpdateDeletedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateDeletedRows(ByVal dataSet As Global.DordaFen.DordaFenDBDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._transactionSingleTBLTableAdapter) Is Nothing) Then
                 Dim deletedRows() As Global.System.Data.DataRow = dataSet.TransactionSingleTBL.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
@@ -199,6 +205,21 @@ Namespace DordaFenDBDataSetTableAdapters
                 End If
             End If
             Return result
+        End Function
+        
+        '''<summary>
+        '''Remove inserted rows that become updated rows after calling TableAdapter.Update(inserted rows) first
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Function GetRealUpdatedRows(ByVal updatedRows() As Global.System.Data.DataRow, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Global.System.Data.DataRow()
+            Dim realUpdatedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            For Each row As Global.System.Data.DataRow In updatedRows
+                If (allAddedRows.Contains(row) = false) Then
+                    realUpdatedRows.Add(row)
+                End If
+            Next
+            Return realUpdatedRows.ToArray
         End Function
         
         '''<summary>
@@ -231,6 +252,7 @@ Namespace DordaFenDBDataSetTableAdapters
                 Throw New Global.System.ApplicationException("The transaction cannot begin. The current data connection does not support transactions or the current state is not allowing the transaction to begin.")
             End If
             Dim allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
             Dim adaptersWithAcceptChangesDuringUpdate As Global.System.Collections.Generic.List(Of Global.System.Data.Common.DataAdapter) = New Global.System.Collections.Generic.List(Of Global.System.Data.Common.DataAdapter)()
             Dim revertConnections As Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.IDbConnection) = New Global.System.Collections.Generic.Dictionary(Of Object, Global.System.Data.IDbConnection)()
             Dim result As Integer = 0
@@ -268,13 +290,13 @@ Namespace DordaFenDBDataSetTableAdapters
                     End If
                 End If
                 If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
-                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
+                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows, allAddedRows))
                 Else
-                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows))
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateInsertedRows(dataSet, allChangedRows, allAddedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                 End If
-                result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows))
+                result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows, allAddedRows))
                 workTransaction.Commit
                 For Each row As Global.System.Data.DataRow In allChangedRows
                     row.AcceptChanges
@@ -285,6 +307,11 @@ Namespace DordaFenDBDataSetTableAdapters
                     Global.System.Diagnostics.Debug.Assert((Not (backupDataSet) Is Nothing))
                     dataSet.Clear
                     dataSet.Merge(backupDataSet)
+                Else
+                    For Each row As Global.System.Data.DataRow In allAddedRows
+                        row.AcceptChanges
+                        row.SetAdded
+                    Next
                 End If
                 Throw ex
             Finally
