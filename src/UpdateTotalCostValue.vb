@@ -137,10 +137,11 @@ Public Class UpdateTotalCostValue
         End While
         Me.TransactionSingleTBLBindingSource.MoveFirst()
 
-        ' Selects the DataEntryUpd row that StatusTextBox edits. Validate and EndEdit then commit
-        ' "Yes" into that row before Update.
+        ' Selects the DataEntryUpd row that StatusTextBox edits. WriteValue puts "Yes" into that row
+        ' (the text box is not validated while the form is hidden), and EndEdit commits it before Update.
         Me.DataEntryUpdBindingSource.Filter = "UpdName = 'TransactionUpdV2'"
         Me.StatusTextBox.Text = "Yes"
+        Me.StatusTextBox.DataBindings("Text").WriteValue()
         Me.Validate()
         Me.DataEntryUpdBindingSource.EndEdit()
         Me.DataEntryUpdTableAdapter.Update(Me.DordaFenDBDataSet)
