@@ -2,7 +2,6 @@
 ' (one thread and one SQLite connection per client) and runs the SQL on a SQLite file.
 '
 ' Usage: SqlServerStub.exe <port> <database-file.sqlite> [script.sql ...]
-' Set SQLSERVERSTUB_FULL_LOG=1 to log whole statements (else cut at 200 characters).
 ' The scripts are run only when the database file does not exist yet (it is then created);
 ' an existing file is used as it is and the scripts are ignored.
 Imports System.Net.Sockets

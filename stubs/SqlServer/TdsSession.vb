@@ -82,7 +82,7 @@ Public Class TdsSession
 
     Private Sub Log(text As String)
         text = text.Replace(vbCr, " ").Replace(vbLf, " ")
-        If text.Length > 200 AndAlso Environment.GetEnvironmentVariable("SQLSERVERSTUB_FULL_LOG") <> "1" Then text = text.Substring(0, 200) & "..."
+        If text.Length > 200 Then text = text.Substring(0, 200) & "..."
         Program.Log("[" & id & "] " & text)
     End Sub
 
