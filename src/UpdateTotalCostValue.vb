@@ -55,8 +55,9 @@ Public Class UpdateTotalCostValue
                 If MModeOfItemTextBox.Text <> "SERVICES" Then
 
                     ' Cell 6 is MCostRate. For example, rate 100 minus a per-item discount of 5
-                    ' gives 95.
-                    Me.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = Val(MRateTextBox.Text) - Val(MDiscAmtPerItemTextBox.Text)
+                    ' gives 95. The text boxes show the values in the current culture, so CDbl reads
+                    ' them; an empty box (NULL) counts as 0.
+                    Me.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = If(MRateTextBox.Text = "", 0, CDbl(MRateTextBox.Text)) - If(MDiscAmtPerItemTextBox.Text = "", 0, CDbl(MDiscAmtPerItemTextBox.Text))
 
                 Else
                     Me.TransactionsTBLDataGridView.CurrentRow.Cells(6).Value = 0
@@ -109,9 +110,9 @@ Public Class UpdateTotalCostValue
         While Zz < Val(XTS)
 
             ' Shows only the lines whose voucher name, type, invoice number and branch match the
-            ' current header row (cells 1 to 4).
-            Me.TransactionsTBLBindingSource.Filter = "MVoucherName ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value & "'" & "and MVoucherType ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value & "'" & "and MInvNo ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value & "'" & "and MBranch ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value & "'"
-            Dim value As String = 0
+            ' current header row (cells 1 to 4). An apostrophe in a value is doubled inside the quotes.
+            Me.TransactionsTBLBindingSource.Filter = "MVoucherName ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(1).Value.ToString.Replace("'", "''") & "'" & "and MVoucherType ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(2).Value.ToString.Replace("'", "''") & "'" & "and MInvNo ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(3).Value & "'" & "and MBranch ='" & TransactionSingleTBLDataGridView.CurrentRow.Cells(4).Value.ToString.Replace("'", "''") & "'"
+            Dim value As Decimal = 0
 
             ' Adds up MTotalCost of the filtered lines. If no line matches, the header total is 0.
             For p As Integer = 0 To TransactionsTBLDataGridView.RowCount - 1

@@ -15,6 +15,7 @@ Public Class ProgramTests
     Private Shared Sub StartAndClick(x As Double, y As Double)
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(StubServer.ExeDir, "DordaFen.exe") & """") With {.UseShellExecute = False}
         info.EnvironmentVariables("MONO_IOMAP") = "all"
+        info.EnvironmentVariables("LC_ALL") = "de_DE.UTF-8" ' a culture with a decimal comma
         Using program As Process = Process.Start(info)
             Try
                 Dim window As String = Run("timeout", "60 xdotool search --sync --onlyvisible --name ""Update Transactions 001""").Split(ChrW(10))(0).Trim()
@@ -37,15 +38,16 @@ Public Class ProgramTests
     ' the Sales line keeps its cost rate; every MTotalCost = MQty * MCostRate. Each header's MSTotalCost is the
     ' sum of its lines by voucher name, type, invoice number and branch (the 'Other' branch line belongs to no
     ' header; Receipt Note 7 has no lines and gets 0). DataEntryUpd 'TransactionUpdV2' gets Status Yes.
+    ' The fractions (discount 5.25) and the branch King's Road must survive the decimal comma and the filter.
     <Fact>
     Public Sub UpdateAndCloseWritesCostsTotalsAndStatusThenEnds()
         Using server As New StubServer()
             StartAndClick(0.498, 0.667)
             Dim lines As DataTable = server.Query("SELECT MCostRate, MTotalCost FROM TransactionsTBL ORDER BY MID")
-            Assert.Equal({95D, 0D, 95D, 50D}, Column(lines, "MCostRate"))
-            Assert.Equal({950D, 0D, 380D, 100D}, Column(lines, "MTotalCost"))
+            Assert.Equal({94.75D, 0D, 95D, 50D}, Column(lines, "MCostRate"))
+            Assert.Equal({947.5D, 0D, 380D, 100D}, Column(lines, "MTotalCost"))
             Dim headers As DataTable = server.Query("SELECT MSTotalCost FROM TransactionSingleTBL ORDER BY MSID")
-            Assert.Equal({950D, 380D, 0D}, Column(headers, "MSTotalCost"))
+            Assert.Equal({947.5D, 380D, 0D}, Column(headers, "MSTotalCost"))
             Assert.Equal("Yes", server.Query("SELECT Status FROM DataEntryUpd WHERE UpdName = 'TransactionUpdV2'").Rows(0)(0))
         End Using
     End Sub
