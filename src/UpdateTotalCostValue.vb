@@ -48,7 +48,7 @@ Public Class UpdateTotalCostValue
         ' Runs once per grid row. X is RowCount + 1, so 3 rows give X = 4 and z takes the values
         ' 1, 2 and 3. Moving the binding source also moves the grid's CurrentRow and the bound
         ' text boxes.
-        While z < Val(X)
+        While z < X
             ' Only these inbound voucher types get a new cost rate. Other lines keep their stored
             ' MCostRate, and only their total is recalculated below.
             If MVoucherTypeTextBox.Text = "Purchase" Or MVoucherTypeTextBox.Text = "Receipt Note" Or MVoucherTypeTextBox.Text = "Stock Adjustment IN" Or MVoucherTypeTextBox.Text = "Opening Stock" Or MVoucherTypeTextBox.Text = "Production" Or MVoucherTypeTextBox.Text = "Sales Return" Then
@@ -107,7 +107,7 @@ Public Class UpdateTotalCostValue
 
         Me.TransactionSingleTBLBindingSource.MoveFirst()
         Dim Zz As Integer = 1
-        While Zz < Val(XTS)
+        While Zz < XTS
 
             ' Shows only the lines whose voucher name, type, invoice number and branch match the
             ' current header row (cells 1 to 4). An apostrophe in a value is doubled inside the quotes.
@@ -167,20 +167,17 @@ Public Class UpdateTotalCostValue
         sr = My.Computer.FileSystem.OpenTextFileReader(path)
         Me.txtUserName.Text = sr.ReadLine
         sr.Close()
-        Dim LocationDir5 As String = My.Application.Info.DirectoryPath
-        Dim path5 As String = LocationDir5 & "\ServerPass.dll"
+        Dim path5 As String = LocationDIR & "\ServerPass.dll"
         Dim sr5 As System.IO.StreamReader
         sr5 = My.Computer.FileSystem.OpenTextFileReader(path5)
         Me.txtPassword.Text = sr5.ReadLine
         sr5.Close()
-        Dim LocationDir6 As String = My.Application.Info.DirectoryPath
-        Dim path6 As String = LocationDir6 & "\Company.dll"
+        Dim path6 As String = LocationDIR & "\Company.dll"
         Dim sr6 As System.IO.StreamReader
         sr6 = My.Computer.FileSystem.OpenTextFileReader(path6)
         Me.cmbDatabases.Text = sr6.ReadLine
         sr6.Close()
-        Dim LocationDir7 As String = My.Application.Info.DirectoryPath
-        Dim path7 As String = LocationDir7 & "\ServerName.dll"
+        Dim path7 As String = LocationDIR & "\ServerName.dll"
         Dim sr7 As System.IO.StreamReader
         sr7 = My.Computer.FileSystem.OpenTextFileReader(path7)
         Me.cmbServers.Text = sr7.ReadLine
