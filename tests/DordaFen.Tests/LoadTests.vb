@@ -9,7 +9,7 @@ Public Class LoadTests
         Return form
     End Function
 
-    ' J1: the form's Load builds the connection string from the settings files and fills the three tables;
+    ' The form's Load builds the connection string from the settings files and fills the three tables;
     ' the grids show the headers and the lines.
     <Fact>
     Public Sub LoadFillsTheTablesAndTheGridsShowThem()
@@ -31,7 +31,7 @@ Public Class LoadTests
         End Using
     End Sub
 
-    ' J1 error path: a missing settings file skips the reads after it (On Error GoTo L0), and the
+    ' A missing settings file skips the reads after it (On Error GoTo L0), and the
     ' connection string is built from what was read before it.
     <Fact>
     Public Sub MissingSettingsFileSkipsTheReadsAfterIt()
@@ -47,7 +47,7 @@ Public Class LoadTests
         form.Dispose()
     End Sub
 
-    ' J5: LoadDllBtn rebuilds the connection string from the settings files as they are now.
+    ' LoadDllBtn rebuilds the connection string from the settings files as they are now.
     <Fact>
     Public Sub LoadDllButtonRebuildsTheConnectionString()
         Using server As New StubServer(), form As DordaFen.UpdateTotalCostValue = ShowForm()

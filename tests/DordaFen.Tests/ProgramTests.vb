@@ -34,7 +34,7 @@ Public Class ProgramTests
         Return table.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(name))).ToArray()
     End Function
 
-    ' J2: Update And Close. Inbound lines (Purchase) get MCostRate = MRate - MDiscAmtPerItem, 0 for SERVICES;
+    ' Update And Close: inbound lines (Purchase) get MCostRate = MRate - MDiscAmtPerItem, 0 for SERVICES;
     ' the Sales line keeps its cost rate; every MTotalCost = MQty * MCostRate. Each header's MSTotalCost is the
     ' sum of its lines by voucher name, type, invoice number and branch (the 'Other' branch line belongs to no
     ' header; Receipt Note 7 has no lines and gets 0). DataEntryUpd 'TransactionUpdV2' gets Status Yes.
@@ -52,7 +52,7 @@ Public Class ProgramTests
         End Using
     End Sub
 
-    ' J3: X ends the program and writes nothing.
+    ' X ends the program and writes nothing.
     <Fact>
     Public Sub CloseEndsWithoutWriting()
         Using server As New StubServer()

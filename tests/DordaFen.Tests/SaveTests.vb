@@ -6,7 +6,7 @@ Public Class SaveTests
         Return CType(form.DordaFenDBDataSet.TransactionSingleTBL.Rows(index), TransactionSingleTBLRow)
     End Function
 
-    ' J4: Save writes a changed header back through TableAdapterManager.UpdateAll; the adapter's
+    ' Save writes a changed header back through TableAdapterManager.UpdateAll; the adapter's
     ' optimistic-concurrency UPDATE finds the row by its date, time, money and NULL values.
     <Fact>
     Public Sub SaveWritesAChangedHeaderBack()
